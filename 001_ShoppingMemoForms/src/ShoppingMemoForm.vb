@@ -1,0 +1,78 @@
+Public Class ShoppingMemoForm
+
+	Private Sub RegistButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegistButton.Click
+
+		Dim shoppingData As ShoppingMemo.Libraries.ShoppingData
+		With shoppingData
+			.ItemName = GetItemName()
+			.ItemPrice = GetItemPrice()
+		End With
+		Dim itemList As ArrayList = GetItemList()
+		' This is the same instance held in Tag, so this Add alone stores the item, empty names
+		' included.
+		itemList.Add(shoppingData)
+		SetItemList(itemList)
+
+		Dim shoppingTotalizer As New ShoppingMemo.Libraries.ShoppingTotalizer
+		Dim totalPrice As Integer = shoppingTotalizer.Totalize(itemList)
+		SetTotalPrice(totalPrice)
+
+		Dim shoppingDecider As New ShoppingMemo.Libraries.ShoppingDecider
+		Dim estimatedCost As Integer = GetEstimatedCost()
+		Dim isSurplus As Boolean = shoppingDecider.Decide(estimatedCost, totalPrice)
+		SetSufficiency(isSurplus)
+
+	End Sub
+
+	Private Function GetItemName() As String
+		Return ItemNameTextBox.Text
+	End Function
+
+	Private Function GetItemPrice() As Integer
+		' CInt throws OverflowException once the value passes the Integer range.
+		Return CInt(ItemPriceNumericUpDown.Value)
+	End Function
+
+	Private Function GetItemList() As ArrayList
+
+		' The list lives in the ListView's Tag; a missing or non-ArrayList Tag is replaced by an
+		' empty list, discarding what it held.
+		If IsNothing(ShoppingItemListView.Tag) Or _
+			Not TypeOf ShoppingItemListView.Tag Is ArrayList Then
+			ShoppingItemListView.Tag = New ArrayList
+		End If
+
+		Return CType(ShoppingItemListView.Tag, ArrayList)
+
+	End Function
+
+	Private Sub SetItemList(ByVal itemList As ArrayList)
+
+		' Rebuilt from the whole list each time, so the view mirrors Tag.
+		ShoppingItemListView.Items.Clear()
+
+		Dim shoppingData As Libraries.ShoppingData
+
+		For Each shoppingData In itemList
+
+			Dim listViewItem As New ListViewItem(shoppingData.ItemName)
+			listViewItem.SubItems.Add(CStr(shoppingData.ItemPrice))
+			ShoppingItemListView.Items.Add(listViewItem)
+
+		Next
+
+	End Sub
+
+	Private Function GetEstimatedCost() As Integer
+		Return CInt(EstimatedCostNumericUpDown.Value)
+	End Function
+
+	Private Sub SetTotalPrice(ByVal totalPrice As Integer)
+		TotalFieldLabel.Text = CStr(totalPrice)
+	End Sub
+
+	Private Sub SetSufficiency(ByVal isSurplus As Boolean)
+		IsSurplusFieldLabel.Visible = Not isSurplus
+	End Sub
+
+End Class

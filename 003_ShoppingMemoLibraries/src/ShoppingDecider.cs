@@ -1,0 +1,22 @@
+namespace ShoppingMemo.Libraries
+{
+    public class ShoppingDecider
+    {
+        public ShoppingDecider() { }
+
+        // 目的意識判定
+        public bool Decide(int estimatedValue, int totalPrice)
+        {
+            // Negative inputs never count as covered.
+            if (estimatedValue < 0 || totalPrice < 0)
+            {
+                return false;
+            }
+            else
+            {
+                // Equal values count as covered, e.g. 500 covers 500.
+                return estimatedValue >= totalPrice;
+            }
+        }
+    }
+}
