@@ -24,6 +24,35 @@ namespace ShoppingMemo.Test
 			Assertion.AssertEquals( 1500, shoppingTotalizer.Totalize( this.GetShoppingDataList() ) );
 		}
 
+		/// <summary>
+		/// null の要素と、Integer の範囲を超える合計の扱いを確認します。
+		/// </summary>
+		[Test]
+		public void TestShoppingTotalizeIllegalData()
+		{
+			ShoppingTotalizer shoppingTotalizer = new ShoppingTotalizer();
+			ArrayList dataList = this.GetShoppingDataList();
+
+			// null の要素は合計に加わらない場合
+			dataList.Add( null );
+			Assertion.AssertEquals( 1500, shoppingTotalizer.Totalize( dataList ) );
+
+			// 合計が Integer の範囲を超える場合
+			ShoppingData maxData = new ShoppingData();
+			maxData.ItemPrice = int.MaxValue;
+			dataList.Add( maxData );
+			bool isOverflow = false;
+			try
+			{
+				shoppingTotalizer.Totalize( dataList );
+			}
+			catch ( System.OverflowException )
+			{
+				isOverflow = true;
+			}
+			Assertion.Assert( isOverflow );
+		}
+
 		#region テスト用データの生成
 
 		/// <summary>
