@@ -52,7 +52,7 @@ Partial Class ShoppingMemoForm
 		'ItemPriceNumericUpDown
 		'
 		Me.ItemPriceNumericUpDown.Location = New System.Drawing.Point(220, 239)
-		Me.ItemPriceNumericUpDown.Maximum = New Decimal(New Integer() {1215752192, 23, 0, 0})
+		Me.ItemPriceNumericUpDown.Maximum = New Decimal(New Integer() {2147483647, 0, 0, 0})
 		Me.ItemPriceNumericUpDown.Name = "ItemPriceNumericUpDown"
 		Me.ItemPriceNumericUpDown.Size = New System.Drawing.Size(84, 19)
 		Me.ItemPriceNumericUpDown.TabIndex = 22

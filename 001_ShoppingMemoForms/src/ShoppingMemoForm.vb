@@ -14,7 +14,15 @@ Public Class ShoppingMemoForm
 		SetItemList(itemList)
 
 		Dim shoppingTotalizer As New ShoppingMemo.Libraries.ShoppingTotalizer
-		Dim totalPrice As Integer = shoppingTotalizer.Totalize(itemList)
+		Dim totalPrice As Integer
+		Try
+			totalPrice = shoppingTotalizer.Totalize(itemList)
+		Catch ex As OverflowException
+			' A total past the Integer range cannot be kept, so the item is taken back out.
+			itemList.RemoveAt(itemList.Count - 1)
+			SetItemList(itemList)
+			Return
+		End Try
 		SetTotalPrice(totalPrice)
 
 		Dim shoppingDecider As New ShoppingMemo.Libraries.ShoppingDecider
@@ -29,7 +37,7 @@ Public Class ShoppingMemoForm
 	End Function
 
 	Private Function GetItemPrice() As Integer
-		' CInt throws OverflowException once the value passes the Integer range.
+		' The box's Maximum keeps the value within the Integer range for CInt.
 		Return CInt(ItemPriceNumericUpDown.Value)
 	End Function
 
@@ -64,7 +72,8 @@ Public Class ShoppingMemoForm
 	End Sub
 
 	Private Function GetEstimatedCost() As Integer
-		Return CInt(EstimatedCostNumericUpDown.Value)
+		' Any budget past the Integer range covers every total, as Integer.MaxValue does.
+		Return CInt(Math.Min(EstimatedCostNumericUpDown.Value, Integer.MaxValue))
 	End Function
 
 	Private Sub SetTotalPrice(ByVal totalPrice As Integer)

@@ -34,7 +34,32 @@ Public Class ShoppingMemoFormTest
 
 	End Sub
 
-	Private Sub Regist(ByVal shoppingMemoForm As Form, ByVal itemName As String, ByVal itemPrice As Integer)
+	''' <summary>
+	''' 予算と金額に入力できる最大の値で登録でき、合計が Integer の範囲を超える品目は登録されないことを確認します
+	''' </summary>
+	<Test()> _
+	Public Sub TestRegistPastIntegerRange()
+
+		Using shoppingMemoForm As New ShoppingMemoForm
+			shoppingMemoForm.Show()
+			Dim estimatedCostNumericUpDown As NumericUpDown = CType(shoppingMemoForm.Controls("EstimatedCostNumericUpDown"), NumericUpDown)
+			estimatedCostNumericUpDown.Value = estimatedCostNumericUpDown.Maximum
+			Dim maximumPrice As Decimal = CType(shoppingMemoForm.Controls("ItemPriceNumericUpDown"), NumericUpDown).Maximum
+
+			' 金額に入力できる最大の値の場合
+			Regist(shoppingMemoForm, "テレビ", maximumPrice)
+			Assert.AreEqual(CStr(maximumPrice), shoppingMemoForm.Controls("TotalFieldLabel").Text)
+			Assert.IsFalse(shoppingMemoForm.Controls("IsSurplusFieldLabel").Visible)
+
+			' 合計が Integer の範囲を超える場合
+			Regist(shoppingMemoForm, "パン", 1)
+			Assert.AreEqual(1, CType(shoppingMemoForm.Controls("ShoppingItemListView"), ListView).Items.Count)
+			Assert.AreEqual(CStr(maximumPrice), shoppingMemoForm.Controls("TotalFieldLabel").Text)
+		End Using
+
+	End Sub
+
+	Private Sub Regist(ByVal shoppingMemoForm As Form, ByVal itemName As String, ByVal itemPrice As Decimal)
 		shoppingMemoForm.Controls("ItemNameTextBox").Text = itemName
 		CType(shoppingMemoForm.Controls("ItemPriceNumericUpDown"), NumericUpDown).Value = itemPrice
 		CType(shoppingMemoForm.Controls("RegistButton"), Button).PerformClick()
