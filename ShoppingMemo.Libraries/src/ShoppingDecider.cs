@@ -4,7 +4,7 @@ namespace ShoppingMemo.Libraries
     {
         public ShoppingDecider() { }
 
-        // 目的意識判定
+        // 予算内に収まっているかを判定する
         public bool Decide(int estimatedValue, int totalPrice)
         {
             // Negative inputs never count as covered.

@@ -20,7 +20,7 @@ namespace ShoppingMemo.Test
 
 			// 予算内に収まっている場合と超えている場合
 			Assertion.Assert( shoppingDecider.Decide( 1000     , 500 ) );
-			// Arguments appear to be budget then amount. Swapping them flips each expected result,
+			// Arguments are budget then total. Swapping them flips each expected result,
 			// so keep this order.
 			Assertion.Assert( ! shoppingDecider.Decide( 500    , 1000 ) );
 
